@@ -62,9 +62,10 @@ Public Class Form1Tests
     Sub Start_OpensTheWindowWithMenusIconAndTextBox()
         Dim window As String = Nothing
         Using p As Process = StartProgram(window)
+            Dim running As Boolean = Not p.HasExited
+            If running Then p.Kill()
             Assert.NotEqual("", window)
-            Assert.False(p.HasExited)
-            p.Kill()
+            Assert.True(running)
         End Using
         Using f As New Form1()
             Assert.Equal({"File", "Insert"}, f.MainMenuStrip.Items.Cast(Of ToolStripItem)().Select(Function(i) i.Text))
