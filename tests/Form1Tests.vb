@@ -38,6 +38,13 @@ Public Class Form1Tests
         Return titles
     End Function
 
+    ' Writes text to a new .html file in the temporary folder and returns its path.
+    Private Shared Function PageFile(text As String) As String
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".html")
+        IO.File.WriteAllText(file, text)
+        Return file
+    End Function
+
     Private Shared Function Run(command As String, arguments As String) As String
         Dim info As New ProcessStartInfo(command, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True}
         Using p As Process = Process.Start(info)
@@ -85,8 +92,7 @@ Public Class Form1Tests
 
     <Fact>
     Sub OpenWebPage_ReplacesTheTextWithTheFile()
-        Dim file As String = IO.Path.GetTempFileName() & ".html"
-        IO.File.WriteAllText(file, "<html>" & vbNewLine & "</html>")
+        Dim file As String = PageFile("<html>" & vbNewLine & "</html>")
         Using f As New Form1()
             Box(f).Text = "old"
             Assert.Equal({"Please Select Web Page"}, ClickAnswering(f, "Open Web Page", file, "Open"))
@@ -96,8 +102,7 @@ Public Class Form1Tests
 
     <Fact>
     Sub SaveWebPage_WritesTheTextReplacingTheFile()
-        Dim file As String = IO.Path.GetTempFileName() & ".html"
-        IO.File.WriteAllText(file, "a longer page that was there before")
+        Dim file As String = PageFile("a longer page that was there before")
         Using f As New Form1()
             Box(f).Text = "<p>new</p>"
             ClickAnswering(f, "Save Web Page", file, "Save", "OK")
@@ -107,8 +112,7 @@ Public Class Form1Tests
 
     <Fact>
     Sub DeclinedDialogs_LeaveTheTextAndTheFile()
-        Dim file As String = IO.Path.GetTempFileName() & ".html"
-        IO.File.WriteAllText(file, "on disk")
+        Dim file As String = PageFile("on disk")
         Using f As New Form1()
             Box(f).Text = "kept"
             ClickAnswering(f, "New Web Page", Nothing, "No")
